@@ -216,6 +216,8 @@ Public Class frmFundusze
 
             ZerowaniePesel()
 
+            Exit Function
+
         End If
 
         ' The tenth digit carries sex: even means woman (intPłeć 0), odd means man (intPłeć 1).

@@ -89,5 +89,8 @@ Public Class FunduszeTesty
             Assert.Equal({"Wprowadzony numer Pesel 66131512345 jest niepoprawny!", "Wprowadzony numer Pesel ma nieprawidłową długość! Pesel składa się dokładnie z 11 cyfr."}, dialogi.Komunikaty)
         End Using
         Assert.Equal("", okno.LblDataUrodzenia.Text)
+        Sprawdź(okno, "66001512345", New Date(2024, 3, 15))
+        Assert.Equal("", okno.LblDataUrodzenia.Text)
+        Assert.Equal("", okno.txtPesel.Text)
     End Sub
 End Class

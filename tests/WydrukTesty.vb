@@ -11,6 +11,10 @@ Public Class WydrukTesty
         Dim lista = MyProject.Forms.frmWydruk.lstLista.Items.Cast(Of String)()
         Assert.Contains("Wynagrodzenie brutto: " & Kwota("5 000,00"), lista)
         Assert.Contains("Wynagrodzenie netto: " & Kwota("3 613,19"), lista)
+        MyProject.Forms.frmWydruk.btnPowrót.PerformClick()
+        okno.txtBrutto.Text = "4000"
+        okno.Button1.PerformClick()
+        Assert.Contains("Wynagrodzenie brutto: " & Kwota("4 000,00"), MyProject.Forms.frmWydruk.lstLista.Items.Cast(Of String)())
     End Sub
 
     <Fact>

@@ -239,7 +239,17 @@ Public Class frmFundusze
         End If
 
         ' Built as text such as "1985/3/07" and turned into a Date by implicit String-to-Date
-        ' conversion.
+        ' conversion. A day the month does not have, such as 30 February, is refused first.
+        If Not IsDate(IntXXWiek & strRok & "/" & intMiesiąc & "/" & strDzień) Then
+
+            MsgBox(msg)
+
+            ZerowaniePesel()
+
+            Exit Function
+
+        End If
+
         DataUrodzenia = IntXXWiek & strRok & "/" & intMiesiąc & "/" & strDzień
         DataDziś = Today()
 
@@ -988,8 +998,9 @@ Public Class frmFundusze
             DataWiek5560 = DataUrodzenia.AddYears(55)
             DataWiek5560 = DataWiek5560.AddMonths(1)
             ' Moving back by (day - 1) lands on the 1st. Example: born 15 March 1969: 15 March
-            ' 2024, then 15 April 2024, then minus 14 days gives 1 April 2024.
-            DataWiek5560 = DataWiek5560.AddDays(-intDzień + 1)
+            ' 2024, then 15 April 2024, then minus 14 days gives 1 April 2024. The day is read
+            ' after AddMonths, which shortens the 31st to the last day of a shorter month.
+            DataWiek5560 = DataWiek5560.AddDays(-DataWiek5560.Day + 1)
 
         End If
 
@@ -1008,7 +1019,7 @@ Public Class frmFundusze
 
             DataWiek5560 = DataUrodzenia.AddYears(60)
             DataWiek5560 = DataWiek5560.AddMonths(1)
-            DataWiek5560 = DataWiek5560.AddDays(-intDzień + 1)
+            DataWiek5560 = DataWiek5560.AddDays(-DataWiek5560.Day + 1)
 
         End If
 

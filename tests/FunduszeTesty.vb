@@ -27,6 +27,8 @@ Public Class FunduszeTesty
         Assert.Equal("od:  01.04.2021", okno.lblOd.Text)
         Sprawdź(okno, "66031512345", New Date(2021, 3, 31))
         Assert.Equal("naliczany", okno.LblFunduszPracy.Text)
+        Sprawdź(okno, "69013112345", New Date(2024, 2, 1))
+        Assert.Equal("od:  01.02.2024", okno.lblOd.Text)
     End Sub
 
     <Fact>
@@ -37,6 +39,8 @@ Public Class FunduszeTesty
         Assert.Equal("od:  01.06.2021", okno.lblOd.Text)
         Sprawdź(okno, "61060212351", New Date(2021, 6, 2))
         Assert.Equal("naliczany", okno.LblFunduszPracy.Text)
+        Sprawdź(okno, "64053112351", New Date(2024, 6, 1))
+        Assert.Equal("od:  01.06.2024", okno.lblOd.Text)
     End Sub
 
     <Fact>
@@ -86,7 +90,8 @@ Public Class FunduszeTesty
         Using dialogi As New Dialogi()
             Sprawdź(okno, "66131512345", New Date(2024, 3, 15))
             Sprawdź(okno, "6603151234", New Date(2024, 3, 15))
-            Assert.Equal({"Wprowadzony numer Pesel 66131512345 jest niepoprawny!", "Wprowadzony numer Pesel ma nieprawidłową długość! Pesel składa się dokładnie z 11 cyfr."}, dialogi.Komunikaty)
+            Sprawdź(okno, "85023012345", New Date(2024, 3, 15))
+            Assert.Equal({"Wprowadzony numer Pesel 66131512345 jest niepoprawny!", "Wprowadzony numer Pesel ma nieprawidłową długość! Pesel składa się dokładnie z 11 cyfr.", "Wprowadzony numer Pesel 85023012345 jest niepoprawny!"}, dialogi.Komunikaty)
         End Using
         Assert.Equal("", okno.LblDataUrodzenia.Text)
         Sprawdź(okno, "66001512345", New Date(2024, 3, 15))

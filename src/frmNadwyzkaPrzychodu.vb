@@ -6,9 +6,9 @@ Public Class frmNadwyzkaPrzychodu
 #Region "Zatwierdzenie karty"
     Private Sub btnZatwierdz_Click(sender As Object, e As EventArgs) Handles btnZatwierdz.Click
 
-        ' An empty box counts as zero exempt income. CDbl parses with the current culture, whose
-        ' separator the KeyPress handler enforces.
-        If txtPrzychodZwolniony.Text <> "" Then
+        ' An empty box, or one left with the separator alone, counts as zero exempt income. CDbl
+        ' parses with the current culture, whose separator the KeyPress handler enforces.
+        If IsNumeric(txtPrzychodZwolniony.Text) Then
             dblDotychczasowyPrzychod = Math.Round(CDbl(txtPrzychodZwolniony.Text), 2)
         Else
             dblDotychczasowyPrzychod = 0
@@ -134,7 +134,7 @@ Public Class frmNadwyzkaPrzychodu
 #End Region
     Private Sub txtPrzychodZwolniony_TextChanged(sender As Object, e As EventArgs) Handles txtPrzychodZwolniony.TextChanged
 
-        If txtPrzychodZwolniony.Text <> "" Then
+        If IsNumeric(txtPrzychodZwolniony.Text) Then
             dblDotychczasowyPrzychod = Math.Round(CDbl(txtPrzychodZwolniony.Text), 2)
         Else
             dblDotychczasowyPrzychod = 0
@@ -147,10 +147,11 @@ Public Class frmNadwyzkaPrzychodu
             txtPrzychodZwolniony.Text = ""
             txtPrzychodZwolniony.Select()
         Else
-            ' The label is only rewritten for a positive excess; otherwise it keeps its previous
-            ' text.
+            ' With no positive excess the label shows 0, as at Load.
             If Math.Round(Brutto + dblDotychczasowyPrzychod - dblPrógSkali, 2) > 0 Then
                 lblNadwyzka.Text = Format(Math.Round(Brutto + dblDotychczasowyPrzychod - dblPrógSkali, 2).ToString, "Standard")
+            Else
+                lblNadwyzka.Text = Format(0.00, "Standard")
             End If
         End If
 

@@ -1,10 +1,10 @@
 Public Class frmMiesiac
 
-    Dim intIlośćGodzinPrzepracowanych As Integer
+    Dim intIlośćGodzinPrzepracowanych As Double
     Dim dblWynagrodzenieStałe As Double
     Dim dblWynagrodzenieNiepełne As Double
     Dim intIlośćGodzinDoPrzepracowania As Integer
-    Dim intIlośćGodzinNieprzepracowanych As Integer
+    Dim intIlośćGodzinNieprzepracowanych As Double
 
     ''' <summary>
     ''' Closes without passing any value to the main calculator.
@@ -219,7 +219,8 @@ Public Class frmMiesiac
 
         'Pobranie ilości godzin przepracowanych z formularza
 
-        Integer.TryParse(txtIlośćGodzinPrzepracowanych.Text, intIlośćGodzinPrzepracowanych)
+        ' The key filter lets worked hours carry a fraction, such as 120,5.
+        Double.TryParse(txtIlośćGodzinPrzepracowanych.Text, intIlośćGodzinPrzepracowanych)
         ' Hours due are read back from the text box, so the table lookup above must run first. If
         ' no year matched, this picks up whatever the box already held, or 0.
         Integer.TryParse(txtLiczbaGodzinDoPrzepracowania.Text, intIlośćGodzinDoPrzepracowania)
@@ -266,8 +267,8 @@ Public Class frmMiesiac
                     ' Pay for the hours not worked is taken off the full monthly pay. For example,
                     ' 4000 monthly, 168 hours due and 120 worked gives 48 unworked; 4000 / 168 *
                     ' 48 = 1142.857, so the result is 2857.14, the same as 4000 * 120 / 168. The
-                    ' divisor is never 0 here, because the earlier branches need worked hours of
-                    ' at least 1 and no more than hours due.
+                    ' divisor is never 0 here, because the earlier branches need worked hours
+                    ' above 0 and no more than hours due.
                     dblWynagrodzenieNiepełne = dblWynagrodzenieStałe - ((dblWynagrodzenieStałe / intIlośćGodzinDoPrzepracowania) * (intIlośćGodzinNieprzepracowanych))
 
                     ' "n2" uses the current culture, with digit grouping and two decimals.

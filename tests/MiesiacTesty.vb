@@ -28,6 +28,8 @@ Public Class MiesiacTesty
         okno.txtWynagrodzenieStałe.Text = "4000"
         okno.txtIlośćGodzinPrzepracowanych.Text = "160"
         Assert.Equal(Kwota("4 000,00"), okno.txtWynagrodzenieNiepełne.Text)
+        okno.txtIlośćGodzinPrzepracowanych.Text = "80,5"
+        Assert.Equal(Kwota("2 012,50"), okno.txtWynagrodzenieNiepełne.Text)
         okno.txtIlośćGodzinPrzepracowanych.Text = "0"
         Assert.Equal("0,00", okno.txtWynagrodzenieNiepełne.Text)
         Using dialogi As New Dialogi()

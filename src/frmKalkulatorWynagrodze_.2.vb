@@ -442,6 +442,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     KwotaZmniejszjąca = 46.33
 
                 End If
+            ElseIf RokSprawdzenie >= 2020 Then
+                ' From 2020 on the new costs and the 17% rate always apply, so does their amount.
+                KwotaZmniejszjąca = 43.76
             Else
                 KwotaZmniejszjąca = 46.33
             End If

@@ -34,8 +34,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
             txtBrutto.Text = "0,00"
             BruttoToNetto()
             ' The ±0.001 window means the net must match the target to the grosz, since both
-            ' values are rounded to two decimals and the smallest step is 0.01.
-            Do Until KwotaOczekiwana > (KwotaDoWypłaty - 0.001) And KwotaOczekiwana < (KwotaDoWypłaty + 0.001)
+            ' values are rounded to two decimals and the smallest step is 0.01. The search also
+            ' ends when BruttoToNetto has refused a gross above the year's limit and cleared it.
+            Do Until KwotaOczekiwana > (KwotaDoWypłaty - 0.001) And KwotaOczekiwana < (KwotaDoWypłaty + 0.001) Or txtBrutto.Text = ""
                 If methodCounter < 200 Then
                     If KwotaOczekiwana > KwotaDoWypłaty Then
                         ' The step is picked from the size of the net gap and applied to the
@@ -488,7 +489,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         tabTab.TabPages.Remove(tabOgraniczenie)
         txtBrutto.Select()
         ' Setting SelectedIndex raises the year-change handlers, so kup, thresholds and cap
-        ' figures are computed during Load. Index 7 is 2018 in the year mapping.
+        ' figures are computed during Load. Index 7 is 2019 in the year mapping.
         cmbRok.SelectedIndex = 7
         Limit = 0
         chbPrzekroczenieLimitu.Visible = False
@@ -506,7 +507,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 End If
             Else
                 chb26Lat.Enabled = False
-                chb26Lat.Checked = True
+                chb26Lat.Checked = False
             End If
 
             ' Rate options: 2019 with the new costs shows 17 and 17.75 (17 selected), 2019 without

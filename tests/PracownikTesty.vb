@@ -8,6 +8,10 @@ Public Class PracownikTesty
         Dim okno = Główne()
         okno.txtBrutto.Text = "5000"
         Assert.Equal(Kwota("3 613,19"), okno.txtNetto.Text)
+        ' A year typed into the year box: from 2020 the new costs, the 17% rate and their amount.
+        okno.cmbRok.Text = "2020"
+        okno.txtBrutto.Text = "6000"
+        Assert.Equal("793,83", okno.lblPodatekDochodowy.Text)
     End Sub
 
     <Fact>
@@ -52,6 +56,12 @@ Public Class PracownikTesty
             Assert.Equal("Podana wartość jest nieprawidłowa. Należy podać kwotę wynagrodzenia netto!", dialogi.Komunikaty(1))
         End Using
         Assert.Equal("0,00", okno.txtNetto.Text)
+
+        Using dialogi As New Dialogi(Sub(pytanie) Wpisz(pytanie, "30000"))
+            okno.btnNettoToBrutto.PerformClick()
+            Assert.StartsWith("Uwaga! Limit kalkulatora", dialogi.Komunikaty.Last())
+        End Using
+        Assert.Equal("0,00", okno.txtBrutto.Text)
     End Sub
 
     <Fact>
@@ -91,6 +101,8 @@ Public Class PracownikTesty
         Using dialogi As New Dialogi(Sub(nadwyżka)
                                          MyProject.Forms.frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text = "40000"
                                          poOdmowie = MyProject.Forms.frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text
+                                         MyProject.Forms.frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text = "32000"
+                                         MyProject.Forms.frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text = ","
                                          MyProject.Forms.frmNadwyzkaPrzychodu.txtPrzychodZwolniony.Text = "20000"
                                          MyProject.Forms.frmNadwyzkaPrzychodu.btnZatwierdz.PerformClick()
                                          MyProject.Forms.frmNadwyzkaPrzychodu.BtnZakończ.PerformClick()

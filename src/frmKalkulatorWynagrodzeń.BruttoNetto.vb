@@ -118,16 +118,16 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Else
 
 
-                Dim Licz As Double
+                Dim PokazanyLimit As Double
                 ' Non-numeric label text counts as 0.
                 If IsNumeric(lblLimit.Text) = True Then
-                    Double.TryParse(lblLimit.Text, Licz)
+                    Double.TryParse(lblLimit.Text, PokazanyLimit)
                 Else
-                    Licz = 0
+                    PokazanyLimit = 0
                 End If
 
                 'POWYŻEJ LIMITU
-                If chbOgraniczenie.Checked = False Or (Licz = 0 And Limit >= 0) Then
+                If chbOgraniczenie.Checked = False Or (PokazanyLimit = 0 And Limit >= 0) Then
 
                     lblOgraniczoneEmerytRent.Text = "! Ograniczone !"
                     lblOgraniczoneZdrRent1.Text = "! Ograniczone !"
@@ -225,15 +225,15 @@ Partial Public Class frmKalkulatorWynagrodzeń
             Else
 
 
-                Dim Licz As Double
+                Dim PokazanyLimit As Double
                 If IsNumeric(lblLimit.Text) = True Then
-                    Double.TryParse(lblLimit.Text, Licz)
+                    Double.TryParse(lblLimit.Text, PokazanyLimit)
                 Else
-                    Licz = 0
+                    PokazanyLimit = 0
                 End If
 
                 'POWYŻEJ LIMITU
-                If chbOgraniczenie.Checked = False Or (Licz = 0 And Limit >= 0) Then
+                If chbOgraniczenie.Checked = False Or (PokazanyLimit = 0 And Limit >= 0) Then
 
                     Double.TryParse(OgraniczenieRok * 0.015, Rentowe)
                     Double.TryParse(OgraniczenieRok * 0.065, RentowePracodawcy)
@@ -367,7 +367,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             kup = 0
         End If
         ' The year that drives kup and the reduction is read here from cmbRok.Text.
-        If IsNothing(cmbRok.Text.ToString) = False And cmbRok.Text = "" = False Then
+        If IsNothing(cmbRok.Text) = False And cmbRok.Text = "" = False Then
 
             RokSprawdzenie = cmbRok.Text
 
@@ -436,23 +436,23 @@ Partial Public Class frmKalkulatorWynagrodzeń
         If chbKwotaZmniejszająca.Checked = True Then
             If RokSprawdzenie = 2019 Then
                 If chbKUPNowe2019.Checked = True Then
-                    KwotaZmniejszjąca = 43.76
+                    KwotaZmniejszająca = 43.76
                 Else
 
-                    KwotaZmniejszjąca = 46.33
+                    KwotaZmniejszająca = 46.33
 
                 End If
             ElseIf RokSprawdzenie >= 2020 Then
                 ' From 2020 on the new costs and the 17% rate always apply, so does their amount.
-                KwotaZmniejszjąca = 43.76
+                KwotaZmniejszająca = 43.76
             Else
-                KwotaZmniejszjąca = 46.33
+                KwotaZmniejszająca = 46.33
             End If
 
-        Else : KwotaZmniejszjąca = 0
+        Else : KwotaZmniejszająca = 0
         End If
 
-        lblKwotaZmniejszającaPodatek.Text = KwotaZmniejszjąca.ToString("n2")
+        lblKwotaZmniejszającaPodatek.Text = KwotaZmniejszająca.ToString("n2")
 
 
         ' If none of these buttons is checked, Stawka keeps its previous value.
@@ -474,7 +474,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 ' that part.
                 If Math.Round((Brutto + dblDotychczasowyPrzychod), 2) > dblPrógSkali Then
 
-                    PodatekDochodowy = Math.Round((Stawka * (Brutto + dblDotychczasowyPrzychod - dblPrógSkali - SumaSpolecznego - kup)) - KwotaZmniejszjąca, 2)
+                    PodatekDochodowy = Math.Round((Stawka * (Brutto + dblDotychczasowyPrzychod - dblPrógSkali - SumaSpolecznego - kup)) - KwotaZmniejszająca, 2)
                     PodatekHipotetyczny = PodatekDochodowy
 
                     If rdbStawka32.Checked = True And chbPrzekroczenieLimitu.Checked = True Then
@@ -495,8 +495,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         PierwszyProgSkali = 85528.0
                         ' This splits the excess across two rates around 85528. Example: with
                         ' earlier income of 80000 and a gross of 10000, the tax is 0.17 * 5528 +
-                        ' 0.32 * 4472 = 939.76 + 1431.04 = 2370.80, less KwotaZmniejszjąca.
-                        PodatekHipotetyczny = Math.Round(((StawkaPierwsza * (PierwszyProgSkali - dblDotychczasowyPrzychod)) + (StawkaDruga * ((Brutto + dblDotychczasowyPrzychod) - PierwszyProgSkali))) - KwotaZmniejszjąca, 2)
+                        ' 0.32 * 4472 = 939.76 + 1431.04 = 2370.80, less KwotaZmniejszająca.
+                        PodatekHipotetyczny = Math.Round(((StawkaPierwsza * (PierwszyProgSkali - dblDotychczasowyPrzychod)) + (StawkaDruga * ((Brutto + dblDotychczasowyPrzychod) - PierwszyProgSkali))) - KwotaZmniejszająca, 2)
 
                     End If
 
@@ -508,7 +508,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
                     ' At or below the threshold no tax is due. The hypothetical tax still shows
                     ' what would have been charged on Dochód.
                     PodatekDochodowy = 0
-                    PodatekHipotetyczny = Math.Round(((Stawka * Dochód) - KwotaZmniejszjąca), 2)
+                    PodatekHipotetyczny = Math.Round(((Stawka * Dochód) - KwotaZmniejszająca), 2)
 
                 End If
 
@@ -517,8 +517,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Else
             Double.TryParse(lblDochód.Text, Dochód)
             ' Dochód is re-read from its "n0" label, so the tax is figured on whole units.
-            Double.TryParse(Math.Round(((Stawka * Dochód) - KwotaZmniejszjąca), 2), PodatekDochodowy)
-            Double.TryParse(Math.Round(((Stawka * Dochód) - KwotaZmniejszjąca), 2), PodatekHipotetyczny)
+            Double.TryParse(Math.Round(((Stawka * Dochód) - KwotaZmniejszająca), 2), PodatekDochodowy)
+            Double.TryParse(Math.Round(((Stawka * Dochód) - KwotaZmniejszająca), 2), PodatekHipotetyczny)
 
         End If
 
@@ -576,7 +576,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             lblZdrowotneOdliczane.Text = ZdrowotneOdliczane.ToString("n2")
         End If
 
-        If chb26Lat.Checked = True And Math.Round((Brutto + dblDotychczasowyPrzychod), 2) > 0 Then lblPodatekOgranicznony.Text = "Ograniczona !" Else lblPodatekOgranicznony.Text = Nothing
+        If chb26Lat.Checked = True And Math.Round((Brutto + dblDotychczasowyPrzychod), 2) > 0 Then lblPodatekOgraniczony.Text = "Ograniczona !" Else lblPodatekOgraniczony.Text = Nothing
 
         'ZALICZKA
         Double.TryParse((PodatekDochodowy - ZdrowotneOdliczane), Zaliczka)
@@ -589,15 +589,15 @@ Partial Public Class frmKalkulatorWynagrodzeń
         Double.TryParse(txtNetto.Text, KwotaDoWypłaty)
 
         'SPOLECZNE RAZEM
-        Double.TryParse(SumaSpolecznego + SumaSpołecznegoPracod, SpoleczenRazem)
-        lblSpoleczneRazem.Text = SpoleczenRazem.ToString("n2")
+        Double.TryParse(SumaSpolecznego + SumaSpołecznegoPracod, SpoleczneRazem)
+        lblSpoleczneRazem.Text = SpoleczneRazem.ToString("n2")
 
 
         lblZdrowotneRazem.Text = Zdrowotne.ToString("n2")
 
         lblFunduszeRazem.Text = SumaFunduszy.ToString("n2")
 
-        Double.TryParse(SpoleczenRazem + Zdrowotne + SumaFunduszy, ZUSRazem)
+        Double.TryParse(SpoleczneRazem + Zdrowotne + SumaFunduszy, ZUSRazem)
         lblZUSRazem.Text = ZUSRazem.ToString("n2")
 
 
@@ -748,7 +748,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
         lblZdrowotneOdliczOgraniczone.Text = Nothing
 
-        lblPodatekOgranicznony.Text = Nothing
+        lblPodatekOgraniczony.Text = Nothing
 
 
     End Sub
@@ -762,11 +762,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub txtBrutto_TextChanged(sender As Object, e As EventArgs) Handles txtBrutto.TextChanged
 
-        ' test holds the last entry. The option handlers below recalculate only when it is
+        ' OstatniWpis holds the last entry. The option handlers below recalculate only when it is
         ' numeric.
-        test = txtBrutto.Text
+        OstatniWpis = txtBrutto.Text
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             If chbOgraniczenie.Checked = True Then Odśwież()
 
@@ -786,20 +786,20 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub chbKwotaZmniejszająca_Click(sender As Object, e As EventArgs) Handles chbKwotaZmniejszająca.Click
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             ' BruttoToNetto derives the reduction from this checkbox and the year, so the value
             ' set here is replaced during the call.
             If chbKwotaZmniejszająca.Checked = True Then
                 ' 250 stare: 46.33
-                KwotaZmniejszjąca = 46.33
+                KwotaZmniejszająca = 46.33
                 BruttoToNetto()
             Else
-                KwotaZmniejszjąca = 0
+                KwotaZmniejszająca = 0
                 BruttoToNetto()
             End If
 
-            lblKwotaZmniejszającaPodatek.Text = KwotaZmniejszjąca.ToString("n2")
+            lblKwotaZmniejszającaPodatek.Text = KwotaZmniejszająca.ToString("n2")
 
         Else
 
@@ -810,7 +810,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub rdbStawka17_Click(sender As Object, e As EventArgs) Handles rdbStawka17.Click
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             If rdbStawka17.Checked = True Then
 
@@ -829,7 +829,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub rdbStawka1775_Click(sender As Object, e As EventArgs) Handles rdbStawka1775.Click
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             If rdbStawka1775.Checked = True Then
 
@@ -846,7 +846,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub rdbStawka18_Click(sender As Object, e As EventArgs) Handles rdbStawka18.Click
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             If rdbStawka18.Checked = True Then
 
@@ -863,7 +863,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     Private Sub rdbStawka32_Click(sender As Object, e As EventArgs) Handles rdbStawka32.Click
 
-        If IsNumeric(test) = True Then
+        If IsNumeric(OstatniWpis) = True Then
 
             If rdbStawka32.Checked = True Then
 

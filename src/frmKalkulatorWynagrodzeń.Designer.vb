@@ -58,7 +58,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.lblZdrowotneOgraniczone = New System.Windows.Forms.Label()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.lblPodatekOgranicznony = New System.Windows.Forms.Label()
+        Me.lblPodatekOgraniczony = New System.Windows.Forms.Label()
         Me.lblZdrowotneOdliczOgraniczone = New System.Windows.Forms.Label()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.rdbStawka1775 = New System.Windows.Forms.RadioButton()
@@ -173,7 +173,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.GroupBox13 = New System.Windows.Forms.GroupBox()
         Me.btnNiepełnyMiesiąc = New System.Windows.Forms.Button()
         Me.btnInneProdukty = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnWydruk = New System.Windows.Forms.Button()
         Me.Panel1 = New System.Windows.Forms.Panel()
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.GroupBox1.SuspendLayout()
@@ -765,7 +765,7 @@ Partial Class frmKalkulatorWynagrodzeń
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.lblPodatekOgranicznony)
+        Me.GroupBox3.Controls.Add(Me.lblPodatekOgraniczony)
         Me.GroupBox3.Controls.Add(Me.lblZdrowotneOdliczOgraniczone)
         Me.GroupBox3.Controls.Add(Me.Panel2)
         Me.GroupBox3.Controls.Add(Me.lblPodatekHipotetyczny)
@@ -791,14 +791,14 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.GroupBox3.TabIndex = 76
         Me.GroupBox3.TabStop = False
         '
-        'lblPodatekOgranicznony
+        'lblPodatekOgraniczony
         '
-        Me.lblPodatekOgranicznony.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.lblPodatekOgranicznony.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.lblPodatekOgranicznony.Location = New System.Drawing.Point(451, 253)
-        Me.lblPodatekOgranicznony.Name = "lblPodatekOgranicznony"
-        Me.lblPodatekOgranicznony.Size = New System.Drawing.Size(79, 13)
-        Me.lblPodatekOgranicznony.TabIndex = 77
+        Me.lblPodatekOgraniczony.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.lblPodatekOgraniczony.ForeColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.lblPodatekOgraniczony.Location = New System.Drawing.Point(451, 253)
+        Me.lblPodatekOgraniczony.Name = "lblPodatekOgraniczony"
+        Me.lblPodatekOgraniczony.Size = New System.Drawing.Size(79, 13)
+        Me.lblPodatekOgraniczony.TabIndex = 77
         '
         'lblZdrowotneOdliczOgraniczone
         '
@@ -2115,18 +2115,18 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.btnInneProdukty.Text = "Inne produkty"
         Me.btnInneProdukty.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnWydruk
         '
-        Me.Button1.BackColor = System.Drawing.Color.DarkSalmon
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Button1.ForeColor = System.Drawing.Color.Black
-        Me.Button1.Location = New System.Drawing.Point(631, 74)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(116, 26)
-        Me.Button1.TabIndex = 84
-        Me.Button1.Text = "Wydruk LP"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.btnWydruk.BackColor = System.Drawing.Color.DarkSalmon
+        Me.btnWydruk.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnWydruk.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.btnWydruk.ForeColor = System.Drawing.Color.Black
+        Me.btnWydruk.Location = New System.Drawing.Point(631, 74)
+        Me.btnWydruk.Name = "btnWydruk"
+        Me.btnWydruk.Size = New System.Drawing.Size(116, 26)
+        Me.btnWydruk.TabIndex = 84
+        Me.btnWydruk.Text = "Wydruk LP"
+        Me.btnWydruk.UseVisualStyleBackColor = False
         '
         'Panel1
         '
@@ -2146,7 +2146,7 @@ Partial Class frmKalkulatorWynagrodzeń
         Me.BackColor = System.Drawing.Color.SeaShell
         Me.ClientSize = New System.Drawing.Size(764, 747)
         Me.Controls.Add(Me.btnNiepełnyMiesiąc)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnWydruk)
         Me.Controls.Add(Me.tabTab)
         Me.Controls.Add(Me.btnNettoToBrutto)
         Me.Controls.Add(Me.PictureBox1)

@@ -26,7 +26,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Friend WithEvents lblPodstawaERPracodawcy As System.Windows.Forms.Label
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnWydruk As System.Windows.Forms.Button
     ''' <summary>
     ''' Radio buttons exclude each other only within the same parent container, so which of these
     ''' act as alternatives depends on where they are placed.
@@ -39,7 +39,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Friend WithEvents lblHipotetyczny As System.Windows.Forms.Label
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents lblZdrowotneOgraniczone As System.Windows.Forms.Label
-    Friend WithEvents lblPodatekOgranicznony As System.Windows.Forms.Label
+    Friend WithEvents lblPodatekOgraniczony As System.Windows.Forms.Label
     Friend WithEvents lblZdrowotneOdliczOgraniczone As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox

@@ -8,23 +8,23 @@ Partial Public Class frmKalkulatorWynagrodzeń
 #Region "Przelicznik"
     'Przelicznik z Brutto na Netto
     Private Sub btnNettoToBrutto_Click(sender As Object, e As EventArgs) Handles btnNettoToBrutto.Click
-        Dim methodCounter As Integer = 0
-        test = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
+        Dim LicznikKroków As Integer = 0
+        OstatniWpis = InputBox("Podaj kwotę wynagrodzenia netto:", "Wynagrodzenie netto")
         ' Assigning 0 stores "0" in the string, so empty, non-numeric or negative input all
         ' continue as a search for a net of zero.
-        If test = "" Then test = 0
-        If Not IsNumeric(test) Then
+        If OstatniWpis = "" Then OstatniWpis = 0
+        If Not IsNumeric(OstatniWpis) Then
             MsgBox("Podana wartość jest nieprawidłowa. Należy podać kwotę wynagrodzenia netto!")
-            test = 0
+            OstatniWpis = 0
         End If
-        If test < 0 Then
+        If OstatniWpis < 0 Then
             MsgBox("Wynagrodzenie netto musi być liczbą większą od 0!")
-            test = 0
+            OstatniWpis = 0
         End If
         ' Any numeric value under 200000, including 0, goes on to the search; larger amounts clear
         ' the form through Zerowanie.
-        If IsNumeric(test) And test < 200000 Then
-            Double.TryParse(test, Netto)
+        If IsNumeric(OstatniWpis) And OstatniWpis < 200000 Then
+            Double.TryParse(OstatniWpis, Netto)
             ' Rounds the requested net to two decimals through the current culture's format, so
             ' the target is in whole grosze.
             Double.TryParse(Format(Netto, "0.00"), Netto)
@@ -37,7 +37,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
             ' values are rounded to two decimals and the smallest step is 0.01. The search also
             ' ends when BruttoToNetto has refused a gross above the year's limit and cleared it.
             Do Until KwotaOczekiwana > (KwotaDoWypłaty - 0.001) And KwotaOczekiwana < (KwotaDoWypłaty + 0.001) Or txtBrutto.Text = ""
-                If methodCounter < 200 Then
+                If LicznikKroków < 200 Then
                     If KwotaOczekiwana > KwotaDoWypłaty Then
                         ' The step is picked from the size of the net gap and applied to the
                         ' gross. Example: target 5000 from gross 0 steps +1000 until the gap is at
@@ -81,9 +81,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
                         End If
                     End If
                     BruttoToNetto()
-                    methodCounter += 1
+                    LicznikKroków += 1
                 Else : Double.TryParse(Brutto + 10, Brutto)
-                    methodCounter = 0
+                    LicznikKroków = 0
                 End If
             Loop
             txtBrutto.Text = Brutto.ToString("n2")
@@ -111,8 +111,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub chbEmerytalneRentowe_Click(sender As Object, e As EventArgs) Handles chbEmerytalneRentowe.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) Then
+        OstatniWpis = txtBrutto.Text
+        If IsNumeric(OstatniWpis) Then
             If chbEmerytalneRentowe.Checked = True Then
                 chbEmerytalneRentowe.Text = "TAK"
                 chbOgraniczenie.Enabled = True
@@ -138,8 +138,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub chbFunduszPracy_Click(sender As Object, e As EventArgs) Handles chbFunduszPracy.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) Then
+        OstatniWpis = txtBrutto.Text
+        If IsNumeric(OstatniWpis) Then
             If chbFunduszPracy.Checked = True Then chbFunduszPracy.Text = "TAK" Else chbFunduszPracy.Text = "NIE"
             BruttoToNetto()
         Else
@@ -149,8 +149,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub chbFundGwarŚwiadPrac_Click(sender As Object, e As EventArgs) Handles chbFundGwarŚwiadPrac.Click
-        test = txtBrutto.Text
-        If IsNumeric(test) Then
+        OstatniWpis = txtBrutto.Text
+        If IsNumeric(OstatniWpis) Then
             If chbFundGwarŚwiadPrac.Checked = True Then chbFundGwarŚwiadPrac.Text = "TAK" Else chbFundGwarŚwiadPrac.Text = "NIE"
             BruttoToNetto()
         Else
@@ -160,11 +160,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub nmrStopa_Click(sender As Object, e As EventArgs) Handles nmrStopa.Click
-        ' test holds whatever text was last read from txtBrutto or the net prompt, so this check
+        ' OstatniWpis holds whatever text was last read from txtBrutto or the net prompt, so this check
         ' depends on earlier handlers having run.
-        If IsNumeric(test) Then
-            stopa = Convert.ToDouble(nmrStopa.Value)
-            lblWypadkoweTekst.Text = ("Ubezpieczenie wypadkowe " & stopa.ToString("n2") & "%")
+        If IsNumeric(OstatniWpis) Then
+            Stopa = Convert.ToDouble(nmrStopa.Value)
+            lblWypadkoweTekst.Text = ("Ubezpieczenie wypadkowe " & Stopa.ToString("n2") & "%")
             BruttoToNetto()
         Else : Zerowanie()
         End If
@@ -174,9 +174,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
     ''' Same work as nmrStopa_Click, so the rate takes effect however the value changes.
     ''' </summary>
     Private Sub nmrStopa_ValueChanged(sender As Object, e As EventArgs) Handles nmrStopa.ValueChanged
-        If IsNumeric(test) Then
-            stopa = Convert.ToDouble(nmrStopa.Value)
-            lblWypadkoweTekst.Text = ("Ubezpieczenie wypadkowe " & stopa.ToString("n2") & "%")
+        If IsNumeric(OstatniWpis) Then
+            Stopa = Convert.ToDouble(nmrStopa.Value)
+            lblWypadkoweTekst.Text = ("Ubezpieczenie wypadkowe " & Stopa.ToString("n2") & "%")
             BruttoToNetto()
         Else : Zerowanie()
         End If
@@ -191,7 +191,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
     'Zmiana roku
     Private Sub cmbRok_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbRok.SelectedIndexChanged
-        If Not IsNothing(cmbRok.Text.ToString) Then
+        If Not IsNothing(cmbRok.Text) Then
             RokSprawdzenie = CInt(cmbRok.Text)
             ' PierwszyProgSkali is only assigned for years after 2012, and dblPrógSkali only for
             ' 2019 onward.
@@ -265,10 +265,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
         tabTab.SelectTab(2)
 
         ' Fills the cap figures as soon as the tab appears.
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
-    Public Function Ogranicznie()
+    Public Function Ograniczenie()
         'Ustawienie kwoty rocznego ograniczenia podstawy wymiaru emerytury i renty
         Select Case cmbRok.SelectedIndex
             Case 0 '2011
@@ -427,58 +427,58 @@ Partial Public Class frmKalkulatorWynagrodzeń
     'TextBoxy
     Private Sub txtStyczeń_TextChanged(sender As Object, e As EventArgs) Handles txtStyczeń.TextChanged
         ' Every keystroke in a month box recomputes the cap and the net pay.
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtLuty_TextChanged(sender As Object, e As EventArgs) Handles txtLuty.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtMarzec_TextChanged(sender As Object, e As EventArgs) Handles txtMarzec.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtKwiecień_TextChanged(sender As Object, e As EventArgs) Handles txtKwiecień.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtMaj_TextChanged(sender As Object, e As EventArgs) Handles txtMaj.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtCzerwiec_TextChanged(sender As Object, e As EventArgs) Handles txtCzerwiec.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtLipiec_TextChanged(sender As Object, e As EventArgs) Handles txtLipiec.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtSierpień_TextChanged(sender As Object, e As EventArgs) Handles txtSierpień.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtWrzesień_TextChanged(sender As Object, e As EventArgs) Handles txtWrzesień.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtPaździernik_TextChanged(sender As Object, e As EventArgs) Handles txtPaździernik.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtListopad_TextChanged(sender As Object, e As EventArgs) Handles txtListopad.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtGrudzień_TextChanged(sender As Object, e As EventArgs)
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     'RadioButtony
     Private Sub rdbPracaJedna_CheckedChanged(sender As Object, e As EventArgs) Handles rdbPracaJedna.CheckedChanged
         ' Switching between one and several employers fires CheckedChanged on both buttons, so
-        ' Ogranicznie runs twice.
-        Ogranicznie()
+        ' Ograniczenie runs twice.
+        Ograniczenie()
     End Sub
 
 #End Region
@@ -493,7 +493,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         cmbRok.SelectedIndex = 7
         Limit = 0
         chbPrzekroczenieLimitu.Visible = False
-        If Not IsNothing(cmbRok.Text.ToString) Then
+        If Not IsNothing(cmbRok.Text) Then
             Dim rok As Integer
             rok = CInt(cmbRok.Text)
 
@@ -548,24 +548,24 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub cmbRok_SelectedValueChanged(sender As Object, e As EventArgs) Handles cmbRok.SelectedValueChanged
-        ' Ogranicznie recalculates net pay only when an employer option is checked, so
+        ' Ograniczenie recalculates net pay only when an employer option is checked, so
         ' BruttoToNetto is called again here regardless.
-        Ogranicznie()
+        Ograniczenie()
         BruttoToNetto()
     End Sub
 
     'Opcje
     Private Sub rdbPracaWielu_CheckedChanged(sender As Object, e As EventArgs) Handles rdbPracaWielu.CheckedChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     'TextBoxy UWiele
     Private Sub txtSumaWszystkichPracodawców_TextChanged(sender As Object, e As EventArgs) Handles txtSumaWszystkichPracodawców.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 
     Private Sub txtPrzychódDrugiegoPracodawcy_TextChanged(sender As Object, e As EventArgs) Handles txtPrzychódDrugiegoPracodawcy.TextChanged
-        Ogranicznie()
+        Ograniczenie()
     End Sub
 #End Region
 End Class

@@ -227,11 +227,11 @@ Partial Public Class frmKalkulatorWynagrodzeń
         frmOpis.Show()
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnSprawdzFundusze.Click
+    Private Sub btnSprawdzFundusze_Click(sender As Object, e As EventArgs) Handles btnSprawdzFundusze.Click
         frmFundusze.Show()
     End Sub
 
-    Private Sub Wydruk_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnWydruk_Click(sender As Object, e As EventArgs) Handles btnWydruk.Click
         frmWydruk.Show()
     End Sub
 
@@ -244,9 +244,9 @@ Partial Public Class frmKalkulatorWynagrodzeń
     ''' This handler limits input to amounts with at most one separator, which may not come first,
     ''' no leading zero before another digit, and at most two decimal places.
     ''' </summary>
-    Private Sub txtText_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtBrutto.KeyPress, txtStyczeń.KeyPress, txtMaj.KeyPress, txtMarzec.KeyPress, txtLuty.KeyPress, txtListopad.KeyPress, txtLipiec.KeyPress, txtKwiecień.KeyPress, txtCzerwiec.KeyPress, txtWrzesień.KeyPress, txtSumaWszystkichPracodawców.KeyPress, txtSierpień.KeyPress, txtPrzychódDrugiegoPracodawcy.KeyPress, txtPaździernik.KeyPress
+    Private Sub txtLiczba_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles txtBrutto.KeyPress, txtStyczeń.KeyPress, txtMaj.KeyPress, txtMarzec.KeyPress, txtLuty.KeyPress, txtListopad.KeyPress, txtLipiec.KeyPress, txtKwiecień.KeyPress, txtCzerwiec.KeyPress, txtWrzesień.KeyPress, txtSumaWszystkichPracodawców.KeyPress, txtSierpień.KeyPress, txtPrzychódDrugiegoPracodawcy.KeyPress, txtPaździernik.KeyPress
         Dim decimalSeparator As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
-        Dim NewText As TextBox = DirectCast(sender, TextBox)
+        Dim txt As TextBox = DirectCast(sender, TextBox)
 
         ' Backspace is always let through, so any rejected state can be edited back.
         If e.KeyChar = ControlChars.Back Then
@@ -256,26 +256,26 @@ Partial Public Class frmKalkulatorWynagrodzeń
                 e.KeyChar = ","
             End If
             ' This checks the whole text, so a separator cannot be typed even over a selected one.
-            If (e.KeyChar = "," And DirectCast(sender, TextBox).Text.Contains(",")) Then
+            If (e.KeyChar = "," And txt.Text.Contains(",")) Then
                 e.Handled = True
             End If
-            If (e.KeyChar = "," And NewText.SelectionStart = 0) Then
+            If (e.KeyChar = "," And txt.SelectionStart = 0) Then
                 e.Handled = True
             End If
-            If (e.KeyChar = "0" And NewText.SelectionStart = 1) Then
-                If Microsoft.VisualBasic.Left(NewText.Text, 1) = "0" Then
+            If (e.KeyChar = "0" And txt.SelectionStart = 1) Then
+                If Microsoft.VisualBasic.Left(txt.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If (e.KeyChar <> "," And NewText.SelectionStart = 1) Then
-                If Microsoft.VisualBasic.Left(NewText.Text, 1) = "0" Then
+            If (e.KeyChar <> "," And txt.SelectionStart = 1) Then
+                If Microsoft.VisualBasic.Left(txt.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
             ' Once two decimals exist, every key except backspace is rejected wherever the caret
             ' is.
-            If (NewText.Text.IndexOf(",") <> -1) Then
-                If (NewText.Text.Length >= NewText.Text.IndexOf(",") + 3) Then
+            If (txt.Text.IndexOf(",") <> -1) Then
+                If (txt.Text.Length >= txt.Text.IndexOf(",") + 3) Then
                     e.Handled = True
                 End If
             End If
@@ -288,24 +288,24 @@ Partial Public Class frmKalkulatorWynagrodzeń
             If e.KeyChar = "," Then
                 e.KeyChar = "."
             End If
-            If (e.KeyChar = "." And DirectCast(sender, TextBox).Text.Contains(".")) Then
+            If (e.KeyChar = "." And txt.Text.Contains(".")) Then
                 e.Handled = True
             End If
-            If (e.KeyChar = "." And NewText.SelectionStart = 0) Then
+            If (e.KeyChar = "." And txt.SelectionStart = 0) Then
                 e.Handled = True
             End If
-            If (e.KeyChar = "0" And NewText.SelectionStart = 1) Then
-                If Microsoft.VisualBasic.Left(NewText.Text, 1) = "0" Then
+            If (e.KeyChar = "0" And txt.SelectionStart = 1) Then
+                If Microsoft.VisualBasic.Left(txt.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If (e.KeyChar <> "." And NewText.SelectionStart = 1) Then
-                If Microsoft.VisualBasic.Left(NewText.Text, 1) = "0" Then
+            If (e.KeyChar <> "." And txt.SelectionStart = 1) Then
+                If Microsoft.VisualBasic.Left(txt.Text, 1) = "0" Then
                     e.Handled = True
                 End If
             End If
-            If (NewText.Text.IndexOf(".") <> -1) Then
-                If (NewText.Text.Length >= NewText.Text.IndexOf(".") + 3) Then
+            If (txt.Text.IndexOf(".") <> -1) Then
+                If (txt.Text.Length >= txt.Text.IndexOf(".") + 3) Then
                     e.Handled = True
                 End If
             End If
@@ -349,7 +349,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     End Sub
 
     Private Sub chbKUPNowe2019_CheckedChanged(sender As Object, e As EventArgs) Handles chbKUPNowe2019.CheckedChanged
-        If IsNothing(cmbRok.Text.ToString) = False And cmbRok.Text <> "" Then
+        If IsNothing(cmbRok.Text) = False And cmbRok.Text <> "" Then
             ' CInt throws if the year text is not a number.
             RokSprawdzenie = CInt(cmbRok.Text)
             If RokSprawdzenie = 2019 Then

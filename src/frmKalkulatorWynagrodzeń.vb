@@ -41,10 +41,10 @@ Partial Public Class frmKalkulatorWynagrodzeń
     ''' </summary>
     Dim kup As Double
     Dim Dochód As Double
-    Dim KwotaZmniejszjąca As Double
+    Dim KwotaZmniejszająca As Double
     Dim KwotaDoWypłaty As Double
     Dim KwotaOczekiwana As Double
-    Dim test As String
+    Dim OstatniWpis As String
     Dim Emerytalne As Double
     Dim EmerytalnePracodawcy As Double
     Dim Rentowe As Double
@@ -71,7 +71,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Dim PodatekHipotetyczny As Double
     Dim ZdrowotneOdliczane As Double
     Dim Zaliczka As Double
-    Dim SpoleczenRazem As Double
+    Dim SpoleczneRazem As Double
     Dim ZUSRazem As Double
     Dim NarzutRazem As Double
     Dim KosztyRazem As Double

@@ -7,13 +7,13 @@ Public Class WydrukTesty
     Public Sub ListaPłacPokazujeBieżąceKwoty()
         Dim okno = Główne()
         okno.txtBrutto.Text = "5000"
-        okno.Button1.PerformClick()
+        okno.btnWydruk.PerformClick()
         Dim lista = MyProject.Forms.frmWydruk.lstLista.Items.Cast(Of String)()
         Assert.Contains("Wynagrodzenie brutto: " & Kwota("5 000,00"), lista)
         Assert.Contains("Wynagrodzenie netto: " & Kwota("3 613,19"), lista)
         MyProject.Forms.frmWydruk.btnPowrót.PerformClick()
         okno.txtBrutto.Text = "4000"
-        okno.Button1.PerformClick()
+        okno.btnWydruk.PerformClick()
         Assert.Contains("Wynagrodzenie brutto: " & Kwota("4 000,00"), MyProject.Forms.frmWydruk.lstLista.Items.Cast(Of String)())
     End Sub
 

@@ -67,7 +67,7 @@ Public Class frmFundusze
     ''' <summary>
     ''' Shows today's date with the month in the Polish genitive form, e.g. "5  marca  2024 r.".
     ''' </summary>
-    Private Sub FrmKalkulator_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFundusze_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         txtPesel.Select()
 
@@ -340,9 +340,9 @@ Public Class frmFundusze
 
         strPesel = txtPesel.Text
 
-        Dim strLenght As Integer = Me.strPesel.ToString().Length
+        Dim intDługość As Integer = strPesel.Length
 
-        If strLenght = 11 Then
+        If intDługość = 11 Then
 
             Pesel()
 
@@ -366,7 +366,7 @@ Public Class frmFundusze
 
             End If
 
-        ElseIf strLenght < 11 Then
+        ElseIf intDługość < 11 Then
 
             MsgBox("Wprowadzony numer Pesel ma nieprawidłową długość! Pesel składa się dokładnie z 11 cyfr.")
 
@@ -387,9 +387,9 @@ Public Class frmFundusze
 
             strPesel = txtPesel.Text
 
-            Dim strLenght As Integer = Me.strPesel.ToString().Length
+            Dim intDługość As Integer = strPesel.Length
 
-            If strLenght = 11 Then
+            If intDługość = 11 Then
 
                 Pesel()
 
@@ -411,7 +411,7 @@ Public Class frmFundusze
 
                 End If
 
-            ElseIf strLenght < 11 Then
+            ElseIf intDługość < 11 Then
 
                 MsgBox("Wprowadzony numer Pesel ma nieprawidłową długość! Pesel składa się dokładnie z 11 cyfr.")
 
@@ -790,7 +790,7 @@ Public Class frmFundusze
 
                         Case Is < 30
 
-                            Zatrudnieiebezrobotnego()
+                            ZatrudnienieBezrobotnego()
                             Label2.Visible = False
                             Label3.Visible = False
                             LblFunduszPracy.Visible = False
@@ -800,7 +800,7 @@ Public Class frmFundusze
 
                             If intWiekMiesięcyWyliczenie < 0 Then
 
-                                Zatrudnieiebezrobotnego()
+                                ZatrudnienieBezrobotnego()
 
                                 Label2.Visible = False
                                 Label3.Visible = False
@@ -813,7 +813,7 @@ Public Class frmFundusze
 
                                 If intWiekDniWyliczenie < 0 Then
 
-                                    Zatrudnieiebezrobotnego()
+                                    ZatrudnienieBezrobotnego()
 
                                     Label2.Visible = False
                                     Label3.Visible = False
@@ -1234,7 +1234,7 @@ Public Class frmFundusze
     ''' Same 12-month window as ZatrudnienieZUP, with the description for an unemployed person under
     ''' 30.
     ''' </summary>
-    Function Zatrudnieiebezrobotnego()
+    Function ZatrudnienieBezrobotnego()
 
         DataWyliczenieCase1 = DataWyliczenie.AddMonths(1)
         intMiesiącCase = Month(DataWyliczenieCase1)

@@ -32,7 +32,7 @@ Partial Class frmMiesiac
         Me.Label6 = New System.Windows.Forms.Label()
         Me.txtWynagrodzenieNiepełne = New System.Windows.Forms.TextBox()
         Me.BtnZakończ = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnZatwierdz = New System.Windows.Forms.Button()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtLiczbaGodzinDoPrzepracowania = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
@@ -131,17 +131,17 @@ Partial Class frmMiesiac
         Me.BtnZakończ.Text = "Anuluj"
         Me.BtnZakończ.UseVisualStyleBackColor = True
         '
-        'Button1
+        'btnZatwierdz
         '
-        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.Button1.ForeColor = System.Drawing.SystemColors.HotTrack
-        Me.Button1.Location = New System.Drawing.Point(374, 383)
-        Me.Button1.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(116, 26)
-        Me.Button1.TabIndex = 51
-        Me.Button1.Text = "Zatwierdź"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.btnZatwierdz.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.btnZatwierdz.ForeColor = System.Drawing.SystemColors.HotTrack
+        Me.btnZatwierdz.Location = New System.Drawing.Point(374, 383)
+        Me.btnZatwierdz.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
+        Me.btnZatwierdz.Name = "btnZatwierdz"
+        Me.btnZatwierdz.Size = New System.Drawing.Size(116, 26)
+        Me.btnZatwierdz.TabIndex = 51
+        Me.btnZatwierdz.Text = "Zatwierdź"
+        Me.btnZatwierdz.UseVisualStyleBackColor = True
         '
         'Label7
         '
@@ -172,7 +172,7 @@ Partial Class frmMiesiac
         Me.ClientSize = New System.Drawing.Size(532, 433)
         Me.Controls.Add(Me.txtLiczbaGodzinDoPrzepracowania)
         Me.Controls.Add(Me.Label7)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnZatwierdz)
         Me.Controls.Add(Me.BtnZakończ)
         Me.Controls.Add(Me.txtWynagrodzenieNiepełne)
         Me.Controls.Add(Me.Label6)
@@ -202,7 +202,7 @@ Partial Class frmMiesiac
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents txtWynagrodzenieNiepełne As System.Windows.Forms.TextBox
     Friend WithEvents BtnZakończ As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnZatwierdz As System.Windows.Forms.Button
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents txtLiczbaGodzinDoPrzepracowania As System.Windows.Forms.TextBox
 End Class

@@ -1,10 +1,10 @@
 Public Class frmMiesiac
 
-    Dim intIlośćGodzinPrzepracowanych As Double
+    Dim dblIlośćGodzinPrzepracowanych As Double
     Dim dblWynagrodzenieStałe As Double
     Dim dblWynagrodzenieNiepełne As Double
     Dim intIlośćGodzinDoPrzepracowania As Integer
-    Dim intIlośćGodzinNieprzepracowanych As Double
+    Dim dblIlośćGodzinNieprzepracowanych As Double
 
     ''' <summary>
     ''' Closes without passing any value to the main calculator.
@@ -220,7 +220,7 @@ Public Class frmMiesiac
         'Pobranie ilości godzin przepracowanych z formularza
 
         ' The key filter lets worked hours carry a fraction, such as 120,5.
-        Double.TryParse(txtIlośćGodzinPrzepracowanych.Text, intIlośćGodzinPrzepracowanych)
+        Double.TryParse(txtIlośćGodzinPrzepracowanych.Text, dblIlośćGodzinPrzepracowanych)
         ' Hours due are read back from the text box, so the table lookup above must run first. If
         ' no year matched, this picks up whatever the box already held, or 0.
         Integer.TryParse(txtLiczbaGodzinDoPrzepracowania.Text, intIlośćGodzinDoPrzepracowania)
@@ -230,10 +230,10 @@ Public Class frmMiesiac
         If txtIlośćGodzinPrzepracowanych.Text = "" Then
             txtWynagrodzenieNiepełne.Text = ""
 
-        ElseIf intIlośćGodzinPrzepracowanych = 0 Then
+        ElseIf dblIlośćGodzinPrzepracowanych = 0 Then
             txtWynagrodzenieNiepełne.Text = "0,00"
 
-        ElseIf intIlośćGodzinPrzepracowanych > intIlośćGodzinDoPrzepracowania Then
+        ElseIf dblIlośćGodzinPrzepracowanych > intIlośćGodzinDoPrzepracowania Then
             MsgBox("Ilość godzin przepracowanych nie może być większa od ilości godzin przypadających do przepracowania w danym miesiącu!")
             ' Clearing fires TextChanged, so Wylicz runs again with empty text and blanks the
             ' result.
@@ -260,16 +260,16 @@ Public Class frmMiesiac
 
                 Else
                     ' Ilość godzin nieprzepracowanych
-                    intIlośćGodzinNieprzepracowanych = intIlośćGodzinDoPrzepracowania - intIlośćGodzinPrzepracowanych
+                    dblIlośćGodzinNieprzepracowanych = intIlośćGodzinDoPrzepracowania - dblIlośćGodzinPrzepracowanych
 
-                    System.Math.Round((intIlośćGodzinNieprzepracowanych), 2)
+                    System.Math.Round((dblIlośćGodzinNieprzepracowanych), 2)
 
                     ' Pay for the hours not worked is taken off the full monthly pay. For example,
                     ' 4000 monthly, 168 hours due and 120 worked gives 48 unworked; 4000 / 168 *
                     ' 48 = 1142.857, so the result is 2857.14, the same as 4000 * 120 / 168. The
                     ' divisor is never 0 here, because the earlier branches need worked hours
                     ' above 0 and no more than hours due.
-                    dblWynagrodzenieNiepełne = dblWynagrodzenieStałe - ((dblWynagrodzenieStałe / intIlośćGodzinDoPrzepracowania) * (intIlośćGodzinNieprzepracowanych))
+                    dblWynagrodzenieNiepełne = dblWynagrodzenieStałe - ((dblWynagrodzenieStałe / intIlośćGodzinDoPrzepracowania) * (dblIlośćGodzinNieprzepracowanych))
 
                     ' "n2" uses the current culture, with digit grouping and two decimals.
                     txtWynagrodzenieNiepełne.Text = dblWynagrodzenieNiepełne.ToString("n2")
@@ -314,9 +314,9 @@ Public Class frmMiesiac
     ''' Accepts only digits, backspace and one decimal separator. Both "." and "," are turned into
     ''' the current culture's separator.
     ''' </summary>
-    Private Sub txtText_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIlośćGodzinPrzepracowanych.KeyPress, txtWynagrodzenieStałe.KeyPress
+    Private Sub txtLiczba_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtIlośćGodzinPrzepracowanych.KeyPress, txtWynagrodzenieStałe.KeyPress
 
-        Dim NumberSeperator As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        Dim decimalSeparator As String = Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
         Dim txt As TextBox = CType(sender, TextBox)
 
         'Backspace control
@@ -324,10 +324,10 @@ Public Class frmMiesiac
             e.Handled = False
 
             'Przecinek control
-        ElseIf NumberSeperator = "," Then
+        ElseIf decimalSeparator = "," Then
             If e.KeyChar = "." Then e.KeyChar = ","
 
-            If e.KeyChar = "," And (TryCast(sender, TextBox)).Text.Contains(",") Then
+            If e.KeyChar = "," And txt.Text.Contains(",") Then
                 e.Handled = True
             End If
             ' A separator cannot be the first character.
@@ -364,7 +364,7 @@ Public Class frmMiesiac
 
         Else
             If e.KeyChar = "," Then e.KeyChar = "."
-            If e.KeyChar = "." And (TryCast(sender, TextBox)).Text.Contains(".") Then
+            If e.KeyChar = "." And txt.Text.Contains(".") Then
                 e.Handled = True
             End If
             If e.KeyChar = "." And txt.SelectionStart = 0 Then
@@ -408,7 +408,7 @@ Public Class frmMiesiac
     ''' <summary>
     ''' Copies the result text as it stands, which may be empty, into the main calculator.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub btnZatwierdz_Click(sender As Object, e As EventArgs) Handles btnZatwierdz.Click
 
         ' przekazanie wartości wynagrodzenia do formularza Kalkulator Wynagrodzeń
         frmKalkulatorWynagrodzeń.txtBrutto.Text = txtWynagrodzenieNiepełne.Text

@@ -18,7 +18,7 @@ Public Class frmNadwyzkaPrzychodu
         ' is rejected. Example: limit 1000.00, gross 300.00, exempt 800.00 gives 1100.00, so it
         ' passes with an excess of 100.00.
         If Math.Round(Brutto + dblDotychczasowyPrzychod, 2) <= dblPrógSkali Then
-            MsgBox("Uwaga! Suma przychodów zwolnionych z podatku dochodowego z poprzednich okresów i wartości brutto bieżącego wynagrodzenia nie przekroczyła jeszcze progu limitu podatkowego dla " & frmKalkulatorWynagrodzeń.cmbRok.Text.ToString & " roku.")
+            MsgBox("Uwaga! Suma przychodów zwolnionych z podatku dochodowego z poprzednich okresów i wartości brutto bieżącego wynagrodzenia nie przekroczyła jeszcze progu limitu podatkowego dla " & frmKalkulatorWynagrodzeń.cmbRok.Text & " roku.")
             Exit Sub
         End If
 
@@ -32,7 +32,7 @@ Public Class frmNadwyzkaPrzychodu
     Private Sub frmNadwyzkaPrzychodu_Load(sender As Object, e As EventArgs) Handles Me.Load
     lblLimitRoczny.Text = dblPrógSkali.ToString("n2")
 
-        lblLimit.Text = "Limit roczny za " & frmKalkulatorWynagrodzeń.cmbRok.Text.ToString & " rok"
+        lblLimit.Text = "Limit roczny za " & frmKalkulatorWynagrodzeń.cmbRok.Text & " rok"
 
         ' Before anything is entered, the excess is gross alone over the limit, or 0 when gross
         ' does not exceed it.
@@ -65,8 +65,8 @@ Public Class frmNadwyzkaPrzychodu
     Private Sub txtPrzychodZwolniony_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtPrzychodZwolniony.KeyPress
 
         ' Allow only control characters, digits, and the local decimal separator.
-        Dim decimal_separator As String
-        decimal_separator =
+        Dim decimalSeparator As String
+        decimalSeparator =
             System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
 
         ' Save the text box.
@@ -76,10 +76,10 @@ Public Class frmNadwyzkaPrzychodu
         If (e.KeyChar = ControlChars.Back) Then
             e.Handled = False
         Else
-            If decimal_separator = "," Then
+            If decimalSeparator = "," Then
                 If e.KeyChar = "." Then e.KeyChar = ","
                 If e.KeyChar = "," And
-                (TryCast(sender, TextBox).Text.Contains(",")) Then
+                (txt.Text.Contains(",")) Then
                     e.Handled = True
                 End If
                 ' Do not allow initial dot.
@@ -105,7 +105,7 @@ Public Class frmNadwyzkaPrzychodu
             Else
                 If e.KeyChar = "," Then e.KeyChar = "."
                 If e.KeyChar = "." And
-            (TryCast(sender, TextBox).Text.Contains(".")) Then
+            (txt.Text.Contains(".")) Then
                     e.Handled = True
                 End If
                 ' Do not allow initial dot.
@@ -149,7 +149,7 @@ Public Class frmNadwyzkaPrzychodu
         Else
             ' With no positive excess the label shows 0, as at Load.
             If Math.Round(Brutto + dblDotychczasowyPrzychod - dblPrógSkali, 2) > 0 Then
-                lblNadwyzka.Text = Format(Math.Round(Brutto + dblDotychczasowyPrzychod - dblPrógSkali, 2).ToString, "Standard")
+                lblNadwyzka.Text = Format(Math.Round(Brutto + dblDotychczasowyPrzychod - dblPrógSkali, 2), "Standard")
             Else
                 lblNadwyzka.Text = Format(0.00, "Standard")
             End If

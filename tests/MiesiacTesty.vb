@@ -15,7 +15,7 @@ Public Class MiesiacTesty
         okno.txtIlośćGodzinPrzepracowanych.Text = "120"
         Assert.Equal("176", okno.txtLiczbaGodzinDoPrzepracowania.Text)
         Assert.Equal(Kwota("2 727,27"), okno.txtWynagrodzenieNiepełne.Text)
-        okno.Button1.PerformClick()
+        okno.btnZatwierdz.PerformClick()
         Assert.Equal(Kwota("2 727,27"), MyProject.Forms.frmKalkulatorWynagrodzeń.txtBrutto.Text)
         Assert.Equal(Kwota("2 727,27"), MyProject.Forms.frmKalkulatorWynagrodzeń.lblPodstawChorobowych.Text)
     End Sub

@@ -500,9 +500,6 @@ Partial Public Class frmKalkulatorWynagrodzeń
 
                     End If
 
-                    Double.TryParse(PodatekDochodowy, 2)
-                    Double.TryParse(PodatekHipotetyczny, 2)
-
                 Else
 
                     ' At or below the threshold no tax is due. The hypothetical tax still shows

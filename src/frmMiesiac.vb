@@ -262,8 +262,6 @@ Public Class frmMiesiac
                     ' Ilość godzin nieprzepracowanych
                     dblIlośćGodzinNieprzepracowanych = intIlośćGodzinDoPrzepracowania - dblIlośćGodzinPrzepracowanych
 
-                    System.Math.Round((dblIlośćGodzinNieprzepracowanych), 2)
-
                     ' Pay for the hours not worked is taken off the full monthly pay. For example,
                     ' 4000 monthly, 168 hours due and 120 worked gives 48 unworked; 4000 / 168 *
                     ' 48 = 1142.857, so the result is 2857.14, the same as 4000 * 120 / 168. The

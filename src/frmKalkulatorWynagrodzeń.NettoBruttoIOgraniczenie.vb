@@ -271,31 +271,31 @@ Partial Public Class frmKalkulatorWynagrodzeń
     Public Function Ograniczenie()
         'Ustawienie kwoty rocznego ograniczenia podstawy wymiaru emerytury i renty
         Select Case cmbRok.SelectedIndex
-            Case 0 '2011
+            Case 0 '2012
                 OgraniczenieRok = 105780
                 chbOgraniczenie.Visible = True
-            Case 1 '2012
+            Case 1 '2013
                 OgraniczenieRok = 111390
                 chbOgraniczenie.Visible = True
-            Case 2 '2013
+            Case 2 '2014
                 OgraniczenieRok = 112380
                 chbOgraniczenie.Visible = True
-            Case 3 '2014
+            Case 3 '2015
                 OgraniczenieRok = 118770
                 chbOgraniczenie.Visible = True
-            Case 4 '2015
+            Case 4 '2016
                 OgraniczenieRok = 121650
                 chbOgraniczenie.Visible = True
-            Case 5 '2016
+            Case 5 '2017
                 OgraniczenieRok = 127890
                 chbOgraniczenie.Visible = True
-            Case 6 '2017
+            Case 6 '2018
                 OgraniczenieRok = 133290
                 chbOgraniczenie.Visible = True
-            Case 7 '2018
+            Case 7 '2019
                 OgraniczenieRok = 142950
                 chbOgraniczenie.Visible = True
-            Case 8 '2019
+            Case 8
                 chbOgraniczenie.Visible = False
                 tabTab.TabPages.Remove(tabOgraniczenie)
         End Select
@@ -511,8 +511,8 @@ Partial Public Class frmKalkulatorWynagrodzeń
             End If
 
             ' Rate options: 2019 with the new costs shows 17 and 17.75 (17 selected), 2019 without
-            ' them shows only 18, earlier years only 18, and 2020 onward only 17. They are set
-            ' only here at Load.
+            ' them shows only 18, earlier years only 18, and 2020 onward only 17.
+            ' chbKUPNowe2019_CheckedChanged sets them the same way.
             If rok = 2019 Then
                 'Grupa kolejnych CHECKBOXÓW, aby wyświetlając się działała poprawnie.
                 If chbKUPNowe2019.Checked Then

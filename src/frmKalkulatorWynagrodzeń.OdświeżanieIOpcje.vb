@@ -235,7 +235,7 @@ Partial Public Class frmKalkulatorWynagrodzeń
         frmWydruk.Show()
     End Sub
 
-    Private Sub btnNiepełnyMiesiac_Click(sender As Object, e As EventArgs) Handles btnNiepełnyMiesiąc.Click
+    Private Sub btnNiepełnyMiesiąc_Click(sender As Object, e As EventArgs) Handles btnNiepełnyMiesiąc.Click
         frmMiesiac.Show()
     End Sub
 
